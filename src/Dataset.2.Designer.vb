@@ -457,6 +457,12 @@ Partial Public Class Dataset
             Me.columnDisc_4_Stock.MaxLength = 255
         End Sub
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New ContactsRow(builder)
+        End Function
+        
     End Class
     
 End Class

@@ -412,6 +412,12 @@ Partial Public Class Dataset
             Me.columnSNom_5.MaxLength = 10
         End Sub
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Additional_DataRow(builder)
+        End Function
+        
     End Class
     
 End Class
