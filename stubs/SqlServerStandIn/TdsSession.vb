@@ -12,7 +12,6 @@ Public Class TdsSession
     Private Const PacketSize As Integer = 4096
     Private Const BatchMessage As Byte = 1
     Private Const RpcMessage As Byte = 3
-    Private Const AttentionMessage As Byte = 6
     Private Const LoginMessage As Byte = &H10
     Private Const PreloginMessage As Byte = &H12
     Private Const SpExecuteSql As Integer = 10
@@ -45,8 +44,6 @@ Public Class TdsSession
                     Execute(Answer, Encoding.Unicode.GetString(Reader.ReadBytes(Message.Length)), New List(Of SqliteParameter), False)
                 Case RpcMessage
                     Rpc(Message, Answer)
-                Case AttentionMessage
-                    Answer.DoneToken(TdsTokenWriter.Done, TdsTokenWriter.DoneAttention, 0, 0)
                 Case Else
                     Throw New InvalidDataException("TDS message type " & MessageType & " is not served")
             End Select
@@ -144,9 +141,9 @@ Public Class TdsSession
             Reader.ReadByte()
             Values.Add(New SqliteParameter(Name, ReadValue(Reader)))
         End While
-        If ProcedureId = SpExecuteSql OrElse ProcedureName.Equals("sp_executesql", StringComparison.OrdinalIgnoreCase) Then
+        If ProcedureId = SpExecuteSql Then
             Execute(Answer, CStr(Values(0).Value), Values.Skip(2).ToList(), True)
-        ElseIf ProcedureName.Equals("dbo.BackupToNas", StringComparison.OrdinalIgnoreCase) OrElse ProcedureName.Equals("BackupToNas", StringComparison.OrdinalIgnoreCase) Then
+        ElseIf ProcedureName.Equals("dbo.BackupToNas", StringComparison.OrdinalIgnoreCase) Then
             BackupToNas(Answer)
         Else
             Answer.ErrorToken(2812, "Could not find stored procedure '" & If(ProcedureName = "", "#" & ProcedureId, ProcedureName) & "'.")
@@ -158,7 +155,7 @@ Public Class TdsSession
     Private Shared Function ReadValue(Reader As BinaryReader) As Object
         Dim TypeId As Byte = Reader.ReadByte()
         Select Case TypeId
-            Case &HE7, &HEF
+            Case &HE7
                 Dim MaxLength As Integer = Reader.ReadUInt16()
                 Reader.ReadBytes(5)
                 If MaxLength = &HFFFF Then Return ReadPartlyLengthPrefixed(Reader)
@@ -169,10 +166,9 @@ Public Class TdsSession
                 Dim Length As Byte = Reader.ReadByte()
                 If Length = 0 Then Return DBNull.Value
                 If TypeId = &H68 Then Return Reader.ReadByte() <> 0
-                If TypeId = &H6D Then Return If(Length = 4, CDbl(Reader.ReadSingle()), Reader.ReadDouble())
+                If TypeId = &H6D Then Return Reader.ReadDouble()
                 If TypeId = &H6F Then
-                    Dim Moment As Date = If(Length = 4, New Date(1900, 1, 1).AddDays(Reader.ReadUInt16()).AddMinutes(Reader.ReadUInt16()),
-                                            New Date(1900, 1, 1).AddDays(Reader.ReadInt32()).AddMilliseconds(Math.Round(Reader.ReadUInt32() / 0.3)))
+                    Dim Moment As Date = New Date(1900, 1, 1).AddDays(Reader.ReadInt32()).AddMilliseconds(Math.Round(Reader.ReadUInt32() / 0.3))
                     Return Moment.ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture)
                 End If
                 Select Case Length

@@ -9,7 +9,6 @@ Public Enum WireType
     NVarChar
     NVarCharMax
     SmallInt
-    Int
     BigInt
     Float
     Bit
@@ -22,7 +21,6 @@ Public Class TdsTokenWriter
     Public Const DoneMore As UShort = &H1
     Public Const DoneError As UShort = &H2
     Public Const DoneCount As UShort = &H10
-    Public Const DoneAttention As UShort = &H20
     Public Const SelectCommand As UShort = &HC1
     Public Const Done As Byte = &HFD
     Public Const DoneProc As Byte = &HFE
@@ -107,7 +105,7 @@ Public Class TdsTokenWriter
         Dim Open As Integer = Name.IndexOf("("c)
         If Open > 0 AndAlso Integer.TryParse(Name.Substring(Open + 1).TrimEnd(")"c), Length) Then Name = Name.Substring(0, Open)
         Select Case Name
-            Case "nvarchar", "varchar", "nchar", "char"
+            Case "nvarchar"
                 Return If(Length > 0 AndAlso Length <= 4000, WireType.NVarChar, WireType.NVarCharMax)
             Case "bit"
                 Return WireType.Bit
@@ -115,11 +113,9 @@ Public Class TdsTokenWriter
                 Return WireType.DateTime
             Case "smallint"
                 Return WireType.SmallInt
-            Case "int"
-                Return WireType.Int
             Case "integer", "bigint"
                 Return WireType.BigInt
-            Case "float", "real", "double"
+            Case "float", "real"
                 Return WireType.Float
             Case Else
                 Return WireType.NVarCharMax
@@ -144,7 +140,7 @@ Public Class TdsTokenWriter
                     Writer.Write(CByte(&HE7))
                     Writer.Write(UShort.MaxValue)
                     Writer.Write(Collation)
-                Case WireType.SmallInt, WireType.Int, WireType.BigInt
+                Case WireType.SmallInt, WireType.BigInt
                     Writer.Write(CByte(&H26))
                     Writer.Write(IntSize(Columns(i)))
                 Case WireType.Float
@@ -162,7 +158,7 @@ Public Class TdsTokenWriter
     End Sub
 
     Private Shared Function IntSize(Type As WireType) As Byte
-        Return If(Type = WireType.SmallInt, 2, If(Type = WireType.Int, 4, 8))
+        Return If(Type = WireType.SmallInt, CByte(2), CByte(8))
     End Function
 
     Public Sub Row(Values As Object())
@@ -191,12 +187,12 @@ Public Class TdsTokenWriter
                         End If
                         Writer.Write(0)
                     End If
-                Case WireType.SmallInt, WireType.Int, WireType.BigInt
+                Case WireType.SmallInt, WireType.BigInt
                     Dim Size As Byte = IntSize(Columns(i))
                     Writer.Write(If(IsNull, CByte(0), Size))
                     If Not IsNull Then
                         Dim Number As Long = Convert.ToInt64(Value, CultureInfo.InvariantCulture)
-                        If Size = 2 Then Writer.Write(CShort(Number)) Else If Size = 4 Then Writer.Write(CInt(Number)) Else Writer.Write(Number)
+                        If Size = 2 Then Writer.Write(CShort(Number)) Else Writer.Write(Number)
                     End If
                 Case WireType.Float
                     Writer.Write(If(IsNull, CByte(0), CByte(8)))
