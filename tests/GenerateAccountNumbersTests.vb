@@ -1,7 +1,7 @@
 Public Class GenerateAccountNumbersTests
 
     ' Shows Form1 on the stand-in's database and clicks "Generate Account Numbers", as a user does.
-    Private Shared Function Generate(Server As StandInServer) As List(Of String)
+    Private Shared Function Generate() As List(Of String)
         Using Boxes As New MessageBoxCloser(), Form As New Form1()
             Form.Show()
             Form.btnGenerateAcctNo.PerformClick()
@@ -30,7 +30,7 @@ Public Class GenerateAccountNumbersTests
                            "(1, 'I1', 'A.C.M.E. Ltd', 'Calibration Lab', 'Unit 4', 'North Road', 'A.C.M.E. Ltd', 'Calibration Lab', 'Unit 4', 'North Road', 'Bolt Co', 'Yard'), " &
                            "(2, 'I2', 'Bolt Co', 'Yard', NULL, NULL, 'Bolt Co', 'Yard', NULL, NULL, 'Acme Instruments', 'Stores')")
 
-            Dim Texts As List(Of String) = Generate(Server)
+            Dim Texts As List(Of String) = Generate()
 
             Dim Contacts As DataTable = Server.Query("SELECT Company_Name, Account_No, Last_Update_SQL FROM Contacts ORDER BY Company_Name")
             Assert.Equal({"A.C.M.E. Ltd", "ACME0002"}, {Contacts.Rows(0)(0), Contacts.Rows(0)(1)})
@@ -76,7 +76,7 @@ Public Class GenerateAccountNumbersTests
                 Next
             Next
 
-            Dim Texts As List(Of String) = Generate(Server)
+            Dim Texts As List(Of String) = Generate()
 
             Assert.Equal("A total of 4 account number(s) generated, 4 instrument(s) has\have also been re-linked", Texts.Last())
             Dim Contacts As DataTable = Server.Query("SELECT Account_No FROM Contacts ORDER BY Company_Name")
@@ -95,7 +95,7 @@ Public Class GenerateAccountNumbersTests
         Using Server As New StandInServer(WithBackupFolder:=False)
             Server.Execute("INSERT INTO Contacts (Company_Name, Add1) VALUES ('Orbit Ltd', 'Quay')")
 
-            Dim Texts As List(Of String) = Generate(Server)
+            Dim Texts As List(Of String) = Generate()
 
             Assert.Equal("Server backup failed - continue", Texts(1))
             Assert.Equal("A total of 1 account number(s) generated, 0 instrument(s) has\have also been re-linked", Texts(2))
@@ -110,7 +110,7 @@ Public Class GenerateAccountNumbersTests
             ' A record without its Cal_Ref can't be given to the update that it keys.
             Server.Execute("INSERT INTO [Additional Data] (Cal_Ref, Inst_ID, Cert_Company_Name, Cert_Add1) VALUES (NULL, 'P1', 'Pike Ltd', 'Wharf')")
 
-            Dim Texts As List(Of String) = Generate(Server)
+            Dim Texts As List(Of String) = Generate()
 
             Assert.StartsWith("An Error occurred during customer Pike Ltd. ", Texts.Last())
             Assert.Equal("PIKE0001", Scalar(Server, "SELECT Account_No FROM Contacts WHERE Company_Name = 'Pike Ltd'"))
