@@ -55,6 +55,7 @@ Public Class Form1
 
                 ' A failed backup only warns the user, and the run then goes on to change data
                 ' without a backup.
+                DatabaseConnection.Close()
                 MsgBox("Server backup failed - continue")
 
             End Try
@@ -321,6 +322,7 @@ Public Class Form1
         Catch ex As Exception
             ' cname is set when a contact starts processing, so this names the contact in progress
             ' or the last one handled. It stays empty if the error came earlier.
+            Me.Cursor = Cursors.Default
             MsgBox("An Error occurred during customer " & cname & ". Please report the following error to Cyvonia :" + vbCrLf + ex.Message)
             ProgressBarCustomerAccount.Value = 0
             progressBarInstruments.Value = 0
@@ -358,13 +360,14 @@ Public Class Form1
     End Function
 
     ''' <summary>
-    ''' This reads the first line of each of four files to build the connection string. Only the
-    ''' server address file is checked for existence.
+    ''' This reads the first line of each of four files to build the connection string. All four
+    ''' files are checked for existence.
     ''' </summary>
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Load the Database Connection Properties
 
-        If System.IO.File.Exists("C:\ProCal\Programs\SQLServerAddress.dat") Then
+        If System.IO.File.Exists("C:\ProCal\Programs\SQLServerAddress.dat") AndAlso System.IO.File.Exists("C:\ProCal\Programs\SQLUserName.dat") AndAlso
+            System.IO.File.Exists("C:\ProCal\Programs\SQLPassword.dat") AndAlso System.IO.File.Exists("C:\ProCal\Programs\SQLDBName.dat") Then
 
             Dim SQLServerAddress As String
             Dim SQLUsername As String
