@@ -11,11 +11,11 @@ Public Class Form1
         Me.Cursor = Cursors.WaitCursor
         Me.Update()
 
-        Dim OldAcctNo As String = ""
+        Dim AcctNoPrefix As String = ""
         Dim cname As String = ""
-        Dim cdeptname As String = ""
-        Dim clocationname As String = ""
+        Dim caddress1 As String = ""
         Dim caddress2 As String = ""
+        Dim caddress3 As String = ""
         Dim caddress4 As String = ""
 
 
@@ -80,52 +80,51 @@ Public Class Form1
                 If ((IsDBNull(row.Item(0).ToString)) Or (row.Item(0).ToString = "")) And Not (row.Item(1).ToString) Is "" Then
 
                     cname = row.Item(1).ToString
-                    cdeptname = row.Item(2).ToString
-                    clocationname = row.Item(3).ToString
-                    caddress2 = row.Item(4).ToString
+                    caddress1 = row.Item(2).ToString
+                    caddress2 = row.Item(3).ToString
+                    caddress3 = row.Item(4).ToString
                     caddress4 = row.Item(5).ToString
 
                     lblStatus.Text = "Creating Account Number for Customer Name : " & row.Item(1).ToString
                     Me.Update()
 
-                    ' From here OldAcctNo holds the letter prefix built from the company name.
-                    OldAcctNo = row.Item(1).ToString
+                    AcctNoPrefix = row.Item(1).ToString
 
                     Dim rgx As New System.Text.RegularExpressions.Regex("[^a-zA-Z]")
 
-                    OldAcctNo = rgx.Replace(OldAcctNo, "")
-                    OldAcctNo = OldAcctNo.ToUpper()
+                    AcctNoPrefix = rgx.Replace(AcctNoPrefix, "")
+                    AcctNoPrefix = AcctNoPrefix.ToUpper()
                     ' The prefix is the first four letters of the upper-cased company name, with
                     ' everything but A-Z and a-z dropped. For example, "Acme Ltd." gives
                     ' "ACMELTD", then "ACME", and then "ACME0001". A name with fewer than four
                     ' letters gives a shorter prefix, so "3M" gives "M0001".
-                    OldAcctNo = OldAcctNo.Substring(0, If(OldAcctNo.Length > 4, 4, OldAcctNo.Length))
+                    AcctNoPrefix = AcctNoPrefix.Substring(0, If(AcctNoPrefix.Length > 4, 4, AcctNoPrefix.Length))
 
                     Dim AcctNosequence As Integer = 1
 
-                    NewAcctNo = OldAcctNo & AcctNosequence.ToString("0000")
+                    NewAcctNo = AcctNoPrefix & AcctNosequence.ToString("0000")
 
-                    Dim Exists As Boolean = False
+                    Dim AcctNoIsFree As Boolean = False
 
                     ' A separate table is used for the lookup because ContactsTableAdapter has
                     ' ClearBeforeFill set. Refilling Dataset.Contacts here would clear the rows
                     ' the outer For Each is enumerating.
                     Dim ContactsDataTable As New Dataset.ContactsDataTable
 
-                    ' The loop ends only when FillByAcctNo finds no contact holding NewAcctNo, so
-                    ' Exists becomes True when the code is free. The "0000" format only pads, so a
-                    ' sequence above 9999 adds a fifth digit, as in "ACME10000".
-                    While Not Exists
+                    ' The loop ends only when FillByAcctNo finds no contact holding NewAcctNo. The
+                    ' "0000" format only pads, so a sequence above 9999 adds a fifth digit, as in
+                    ' "ACME10000".
+                    While Not AcctNoIsFree
                         ContactsTableAdapter.FillByAcctNo(ContactsDataTable, NewAcctNo)
 
                         If ContactsDataTable.Rows.Count > 0 Then
 
                             AcctNosequence += 1
-                            NewAcctNo = OldAcctNo & AcctNosequence.ToString("0000")
+                            NewAcctNo = AcctNoPrefix & AcctNosequence.ToString("0000")
 
                         Else
 
-                            Exists = True
+                            AcctNoIsFree = True
 
                         End If
 
@@ -145,19 +144,19 @@ Public Class Form1
 
                     ElseIf row.Item(3).ToString = Nothing Then
 
-                        ContactsTableAdapter.CreateAcctNo1Field(NewAcctNo, CDate(TimeNowString), row.Item(1).ToString, cdeptname)
+                        ContactsTableAdapter.CreateAcctNo1Field(NewAcctNo, CDate(TimeNowString), row.Item(1).ToString, caddress1)
 
                     ElseIf row.Item(4).ToString = Nothing Then
 
-                        ContactsTableAdapter.CreateAcctNo2Fields(NewAcctNo, CDate(TimeNowString), row.Item(1).ToString, cdeptname, clocationname)
+                        ContactsTableAdapter.CreateAcctNo2Fields(NewAcctNo, CDate(TimeNowString), row.Item(1).ToString, caddress1, caddress2)
 
                     ElseIf row.Item(5).ToString = Nothing Then
 
-                        ContactsTableAdapter.CreateAcctNo3Fields(NewAcctNo, CDate(TimeNowString), row.Item(1).ToString, cdeptname, clocationname, caddress2)
+                        ContactsTableAdapter.CreateAcctNo3Fields(NewAcctNo, CDate(TimeNowString), row.Item(1).ToString, caddress1, caddress2, caddress3)
 
                     Else
 
-                        ContactsTableAdapter.CreateAcctNo(NewAcctNo, CDate(TimeNowString), row.Item(1).ToString, cdeptname, clocationname, caddress2, caddress4)
+                        ContactsTableAdapter.CreateAcctNo(NewAcctNo, CDate(TimeNowString), row.Item(1).ToString, caddress1, caddress2, caddress3, caddress4)
 
                     End If
 
@@ -166,27 +165,27 @@ Public Class Form1
 
                     'Update the Instruments Table
 
-                    If cdeptname = Nothing Then
+                    If caddress1 = Nothing Then
 
                         InstrumentsTableAdapter.FillByCustomerNameOnly(Dataset.Instruments, row.Item(1).ToString)
 
-                    ElseIf clocationname = Nothing Then
-
-                        InstrumentsTableAdapter.FillByCustomerName1Field(Dataset.Instruments, row.Item(1).ToString, cdeptname)
-
                     ElseIf caddress2 = Nothing Then
 
-                        InstrumentsTableAdapter.FillByCustomerName2Fields(Dataset.Instruments, row.Item(1).ToString, cdeptname, clocationname)
+                        InstrumentsTableAdapter.FillByCustomerName1Field(Dataset.Instruments, row.Item(1).ToString, caddress1)
+
+                    ElseIf caddress3 = Nothing Then
+
+                        InstrumentsTableAdapter.FillByCustomerName2Fields(Dataset.Instruments, row.Item(1).ToString, caddress1, caddress2)
 
                     Else
 
-                        InstrumentsTableAdapter.FillByCustomerName(Dataset.Instruments, row.Item(1).ToString, cdeptname, clocationname, caddress2)
+                        InstrumentsTableAdapter.FillByCustomerName(Dataset.Instruments, row.Item(1).ToString, caddress1, caddress2, caddress3)
 
                     End If
 
                     ' ClearBeforeFill is set, so Dataset.Instruments now holds only the rows
                     ' matched for this customer. The match uses the company name plus at most
-                    ' dept, location and address2, never address4.
+                    ' address lines 1 to 3, never address line 4.
                     progressBarInstruments.Maximum = Dataset.Instruments.Rows.Count
                     progressBarInstruments.Value = 0
 
@@ -207,21 +206,21 @@ Public Class Form1
                     ' Dataset.Additional_Data is refilled three times, for certificate,
                     ' returned-by and dispatch matches. Each fill clears the previous one, so each
                     ' update loop sees only its own query's rows.
-                    If cdeptname = Nothing Then
+                    If caddress1 = Nothing Then
 
                         Additional_DataTableAdapter.FillByCert_CompanyNameOnly(Dataset.Additional_Data, row.Item(1).ToString)
 
-                    ElseIf clocationname = Nothing Then
-
-                        Additional_DataTableAdapter.FillByCert_CompanyName1Field(Dataset.Additional_Data, row.Item(1).ToString, cdeptname)
-
                     ElseIf caddress2 = Nothing Then
 
-                        Additional_DataTableAdapter.FillByCert_CompanyName2Fields(Dataset.Additional_Data, row.Item(1).ToString, cdeptname, clocationname)
+                        Additional_DataTableAdapter.FillByCert_CompanyName1Field(Dataset.Additional_Data, row.Item(1).ToString, caddress1)
+
+                    ElseIf caddress3 = Nothing Then
+
+                        Additional_DataTableAdapter.FillByCert_CompanyName2Fields(Dataset.Additional_Data, row.Item(1).ToString, caddress1, caddress2)
 
                     Else
 
-                        Additional_DataTableAdapter.FillByCert_CompanyName(Dataset.Additional_Data, row.Item(1).ToString, cdeptname, clocationname, caddress2)
+                        Additional_DataTableAdapter.FillByCert_CompanyName(Dataset.Additional_Data, row.Item(1).ToString, caddress1, caddress2, caddress3)
 
                     End If
 
@@ -234,27 +233,27 @@ Public Class Form1
 
                             ' Cal_Ref and Inst_ID identify the record, and the name fields and
                             ' NewAcctNo are written to it.
-                            Additional_DataTableAdapter.UpdateCertDetails(NewAcctNo, row.Item(1).ToString, If(cdeptname Is Nothing, Nothing, cdeptname), If(clocationname Is Nothing, Nothing, clocationname), If(caddress2 Is Nothing, Nothing, caddress2), If(caddress4 Is Nothing, Nothing, caddress4), AdditionalDataRow.Item("Cal_Ref"), AdditionalDataRow.Item("Inst_ID"))
+                            Additional_DataTableAdapter.UpdateCertDetails(NewAcctNo, row.Item(1).ToString, If(caddress1 Is Nothing, Nothing, caddress1), If(caddress2 Is Nothing, Nothing, caddress2), If(caddress3 Is Nothing, Nothing, caddress3), If(caddress4 Is Nothing, Nothing, caddress4), AdditionalDataRow.Item("Cal_Ref"), AdditionalDataRow.Item("Inst_ID"))
 
                         Next
 
                     End If
 
-                    If cdeptname = Nothing Then
+                    If caddress1 = Nothing Then
 
                         Additional_DataTableAdapter.FillByRetBy_CompanyNameOnly(Dataset.Additional_Data, row.Item(1).ToString)
 
-                    ElseIf clocationname = Nothing Then
-
-                        Additional_DataTableAdapter.FillByRetBy_CompanyName1Field(Dataset.Additional_Data, row.Item(1).ToString, cdeptname)
-
                     ElseIf caddress2 = Nothing Then
 
-                        Additional_DataTableAdapter.FillByRetBy_CompanyName2Fields(Dataset.Additional_Data, row.Item(1).ToString, cdeptname, clocationname)
+                        Additional_DataTableAdapter.FillByRetBy_CompanyName1Field(Dataset.Additional_Data, row.Item(1).ToString, caddress1)
+
+                    ElseIf caddress3 = Nothing Then
+
+                        Additional_DataTableAdapter.FillByRetBy_CompanyName2Fields(Dataset.Additional_Data, row.Item(1).ToString, caddress1, caddress2)
 
                     Else
 
-                        Additional_DataTableAdapter.FillByRetBy_CompanyName(Dataset.Additional_Data, row.Item(1).ToString, cdeptname, clocationname, caddress2)
+                        Additional_DataTableAdapter.FillByRetBy_CompanyName(Dataset.Additional_Data, row.Item(1).ToString, caddress1, caddress2, caddress3)
 
                     End If
 
@@ -265,27 +264,27 @@ Public Class Form1
                             lblStatus.Text = "Updating Returned By for Cal Ref " + AdditionalDataRow.Item("Cal_ref").ToString + "/" + AdditionalDataRow.Item("Inst_ID")
                             Me.Update()
 
-                            Additional_DataTableAdapter.UpdateRetBy(NewAcctNo, row.Item(1).ToString, If(cdeptname Is Nothing, Nothing, cdeptname), If(clocationname Is Nothing, Nothing, clocationname), If(caddress2 Is Nothing, Nothing, caddress2), If(caddress4 Is Nothing, Nothing, caddress4), AdditionalDataRow.Item("Cal_Ref"), AdditionalDataRow.Item("Inst_ID"))
+                            Additional_DataTableAdapter.UpdateRetBy(NewAcctNo, row.Item(1).ToString, If(caddress1 Is Nothing, Nothing, caddress1), If(caddress2 Is Nothing, Nothing, caddress2), If(caddress3 Is Nothing, Nothing, caddress3), If(caddress4 Is Nothing, Nothing, caddress4), AdditionalDataRow.Item("Cal_Ref"), AdditionalDataRow.Item("Inst_ID"))
 
                         Next
 
                     End If
 
-                    If cdeptname = Nothing Then
+                    If caddress1 = Nothing Then
 
                         Additional_DataTableAdapter.FillByDispToCompanyNameOnly(Dataset.Additional_Data, row.Item(1).ToString)
 
-                    ElseIf clocationname = Nothing Then
-
-                        Additional_DataTableAdapter.FillByDispToCompany1Field(Dataset.Additional_Data, row.Item(1).ToString, cdeptname)
-
                     ElseIf caddress2 = Nothing Then
 
-                        Additional_DataTableAdapter.FillByDispToCompany2Fields(Dataset.Additional_Data, row.Item(1).ToString, cdeptname, clocationname)
+                        Additional_DataTableAdapter.FillByDispToCompany1Field(Dataset.Additional_Data, row.Item(1).ToString, caddress1)
+
+                    ElseIf caddress3 = Nothing Then
+
+                        Additional_DataTableAdapter.FillByDispToCompany2Fields(Dataset.Additional_Data, row.Item(1).ToString, caddress1, caddress2)
 
                     Else
 
-                        Additional_DataTableAdapter.FillByDispToCompany(Dataset.Additional_Data, row.Item(1).ToString, cdeptname, clocationname, caddress2)
+                        Additional_DataTableAdapter.FillByDispToCompany(Dataset.Additional_Data, row.Item(1).ToString, caddress1, caddress2, caddress3)
 
                     End If
 
@@ -296,7 +295,7 @@ Public Class Form1
                             lblStatus.Text = "Updating Dispatch To for Cal Ref " + AdditionalDataRow.Item("Cal_ref").ToString + "/" + AdditionalDataRow.Item("Inst_ID")
                             Me.Update()
 
-                            Additional_DataTableAdapter.UpdateDispTo(NewAcctNo, row.Item(1).ToString, If(cdeptname Is Nothing, Nothing, cdeptname), If(clocationname Is Nothing, Nothing, clocationname), If(caddress2 Is Nothing, Nothing, caddress2), If(caddress4 Is Nothing, Nothing, caddress4), AdditionalDataRow.Item("Cal_Ref"), AdditionalDataRow.Item("Inst_ID"))
+                            Additional_DataTableAdapter.UpdateDispTo(NewAcctNo, row.Item(1).ToString, If(caddress1 Is Nothing, Nothing, caddress1), If(caddress2 Is Nothing, Nothing, caddress2), If(caddress3 Is Nothing, Nothing, caddress3), If(caddress4 Is Nothing, Nothing, caddress4), AdditionalDataRow.Item("Cal_Ref"), AdditionalDataRow.Item("Inst_ID"))
 
                         Next
 
