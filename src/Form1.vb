@@ -233,7 +233,7 @@ Public Class Form1
 
                             ' Cal_Ref and Inst_ID identify the record, and the name fields and
                             ' NewAcctNo are written to it.
-                            Additional_DataTableAdapter.UpdateCertDetails(NewAcctNo, row.Item(1).ToString, If(caddress1 Is Nothing, Nothing, caddress1), If(caddress2 Is Nothing, Nothing, caddress2), If(caddress3 Is Nothing, Nothing, caddress3), If(caddress4 Is Nothing, Nothing, caddress4), AdditionalDataRow.Item("Cal_Ref"), AdditionalDataRow.Item("Inst_ID"))
+                            Additional_DataTableAdapter.UpdateCertDetails(NewAcctNo, row.Item(1).ToString, caddress1, caddress2, caddress3, caddress4, AdditionalDataRow.Item("Cal_Ref"), AdditionalDataRow.Item("Inst_ID"))
 
                         Next
 
@@ -264,7 +264,7 @@ Public Class Form1
                             lblStatus.Text = "Updating Returned By for Cal Ref " + AdditionalDataRow.Item("Cal_ref").ToString + "/" + AdditionalDataRow.Item("Inst_ID")
                             Me.Update()
 
-                            Additional_DataTableAdapter.UpdateRetBy(NewAcctNo, row.Item(1).ToString, If(caddress1 Is Nothing, Nothing, caddress1), If(caddress2 Is Nothing, Nothing, caddress2), If(caddress3 Is Nothing, Nothing, caddress3), If(caddress4 Is Nothing, Nothing, caddress4), AdditionalDataRow.Item("Cal_Ref"), AdditionalDataRow.Item("Inst_ID"))
+                            Additional_DataTableAdapter.UpdateRetBy(NewAcctNo, row.Item(1).ToString, caddress1, caddress2, caddress3, caddress4, AdditionalDataRow.Item("Cal_Ref"), AdditionalDataRow.Item("Inst_ID"))
 
                         Next
 
@@ -295,7 +295,7 @@ Public Class Form1
                             lblStatus.Text = "Updating Dispatch To for Cal Ref " + AdditionalDataRow.Item("Cal_ref").ToString + "/" + AdditionalDataRow.Item("Inst_ID")
                             Me.Update()
 
-                            Additional_DataTableAdapter.UpdateDispTo(NewAcctNo, row.Item(1).ToString, If(caddress1 Is Nothing, Nothing, caddress1), If(caddress2 Is Nothing, Nothing, caddress2), If(caddress3 Is Nothing, Nothing, caddress3), If(caddress4 Is Nothing, Nothing, caddress4), AdditionalDataRow.Item("Cal_Ref"), AdditionalDataRow.Item("Inst_ID"))
+                            Additional_DataTableAdapter.UpdateDispTo(NewAcctNo, row.Item(1).ToString, caddress1, caddress2, caddress3, caddress4, AdditionalDataRow.Item("Cal_Ref"), AdditionalDataRow.Item("Inst_ID"))
 
                         Next
 
