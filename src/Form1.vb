@@ -336,25 +336,25 @@ Public Class Form1
     ''' </summary>
     Private Function GenerateRandomChars() As String
 
-        Dim alphanumQuery As New List(Of Integer)
+        Dim characterCodes As New List(Of Integer)
 
-        For dex As Integer = 48 To 57
-            alphanumQuery.Add(dex)
+        For code As Integer = 48 To 57
+            characterCodes.Add(code)
         Next
-        For dex As Integer = 65 To 90
-            alphanumQuery.Add(dex)
+        For code As Integer = 65 To 90
+            characterCodes.Add(code)
         Next
 
-        Dim postfix As New Random
-        Dim finalizedPostfix As New Text.StringBuilder
+        Dim randomGenerator As New Random
+        Dim randomChars As New Text.StringBuilder
 
-        Dim person As Integer
+        Dim index As Integer
         For i As Integer = 1 To 4
-            person = postfix.Next(0, alphanumQuery.Count)
-            finalizedPostfix.Append(Chr(alphanumQuery(person)))
+            index = randomGenerator.Next(0, characterCodes.Count)
+            randomChars.Append(Chr(characterCodes(index)))
         Next
 
-        Return finalizedPostfix.ToString
+        Return randomChars.ToString
 
     End Function
 
